@@ -253,7 +253,7 @@ Public Class Main
     ''' TabStop is cleared along with ReadOnly so that Tab skips the locked boxes. The
     ''' set_n_readwrite methods restore both for the selected form.
     ''' </summary>
-    Private Sub SetAllRBToReadOnly()
+    Private Sub SetAllTextBoxesToReadOnly()
         TB_R1.ReadOnly = True
         TB_R2.ReadOnly = True
         TB_L1.ReadOnly = True
@@ -338,7 +338,7 @@ Public Class Main
             SelectedRB = 1
 
             'Disable all fields that does not apply to the selected radio button
-            SetAllRBToReadOnly()
+            SetAllTextBoxesToReadOnly()
             'Sets the fields for circuit 1 to editable
             set_1_readwrite()
 
@@ -354,7 +354,7 @@ Public Class Main
             'Set the selected radio button to 2
             SelectedRB = 2
             'Disables all editing fields
-            SetAllRBToReadOnly()
+            SetAllTextBoxesToReadOnly()
             'Enable fields that applies to circuit 2
             set_2_readwrite()
 
@@ -370,7 +370,7 @@ Public Class Main
             'Set the selected radio button to 3
             SelectedRB = 3
             'Disables all editing fields
-            SetAllRBToReadOnly()
+            SetAllTextBoxesToReadOnly()
             'Enables all fields that applies to circuit 3
             set_3_readwrite()
 
@@ -386,7 +386,7 @@ Public Class Main
             'Set the selected radio button to 4
             SelectedRB = 4
             'Disables all editing fields
-            SetAllRBToReadOnly()
+            SetAllTextBoxesToReadOnly()
             'Enables all fields that applies to circuit 4
             set_4_readwrite()
         End If
